@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Xunit
-
 Public Class StartTests
 
     ' Runs the program's own start and closes the main form once its message loop is up.
