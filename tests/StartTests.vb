@@ -27,6 +27,7 @@ Public Class StartTests
     Public Sub ClosingMainFormSavesSettingsOnce()
         Dim saves As Integer = 0
         AddHandler My.Settings.SettingsSaving, Sub() saves += 1
+        ' A second read of My.Settings must not add a second save handler.
         Dim again = My.Settings
 
         RunAndCloseMainForm()
